@@ -1,0 +1,367 @@
+namespace SFCSLib
+{
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.GuidAttribute("409A4E39-6249-43EE-AC41-D285AD07C429")]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSLogSnedEvents\0\0")]
+public partial class SFCSLogSnedClass : _DSFCSLogSned, SFCSLogSned, _DSFCSLogSnedEvents_Event
+{
+    /// <summary>
+    /// PreserveSig means a failing call hands its status code back as the return value instead of
+    /// raising a COMException. Callers therefore have to check the returned int themselves, since
+    /// nothing throws for them.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int Load(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void Release();
+    /// <summary>
+    /// Reload takes the same sDlg flag as Load, so both should be given the same value.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int Reload(short sDlg);
+    /// <summary>
+    /// The record count belongs to the most recent Load or Reload. lRec arguments in the item
+    /// getters should stay within this count for the current load.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int GetRecCount();
+    /// <summary>
+    /// Fills pGet by reference through a BSTR. The string is only meaningful when the returned
+    /// status shows success, so callers should not read pGet before checking that status.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int GetRecItemString(int lRec, short sItem, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    /// <summary>
+    /// Same contract as GetRecItemString, but it writes an int through plGet. The value in plGet is
+    /// only usable after the return code has been checked.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int GetRecItemInt(int lRec, short sItem, ref int plGet);
+    /// <summary>
+    /// Clears the pending list of job ids before a new deletion batch. Leaving this out lets ids
+    /// from an earlier batch carry over into the next MakeDelMission call.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void ResetDelInfo();
+    /// <summary>
+    /// Queues one job id for deletion without deleting anything yet. Adding the same id twice is
+    /// passed straight to the server, and this wrapper does nothing to filter duplicates.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddDelInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pJobID);
+    /// <summary>
+    /// Acts on the ids collected since the last ResetDelInfo. The expected order is ResetDelInfo,
+    /// then AddDelInfo for each job, then this call. Its return value is the only signal of whether
+    /// the batch succeeded.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int MakeDelMission();
+    /// <summary>
+    /// DispId -552 is the standard AboutBox id and must stay fixed for containers that rely on it.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void AboutBox();
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.GuidAttribute("4B067C5B-7226-407F-B29A-5CB60531FB0D")]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSLogRecvEvents\0\0")]
+public partial class SFCSLogRecvClass : _DSFCSLogRecv, SFCSLogRecv, _DSFCSLogRecvEvents_Event
+{
+    /// <summary>
+    /// Receive-log twin of SFCSLogSnedClass, with the same DispIds and signatures. Any change made
+    /// to one declaration should be mirrored in the other.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int Load(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void Release();
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int Reload(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int GetRecCount();
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int GetRecItemString(int lRec, short sItem, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int GetRecItemInt(int lRec, short sItem, ref int plGet);
+    /// <summary>
+    /// Starts a fresh deletion list, and must be called before the AddDelInfo calls of each new
+    /// batch.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void ResetDelInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddDelInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pJobID);
+    /// <summary>
+    /// Runs the batch queued since the last ResetDelInfo. PreserveSig means a failure comes back
+    /// only as this return value.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int MakeDelMission();
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void AboutBox();
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.GuidAttribute("68789A01-2565-4306-9BDD-203493D6D57C")]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSPrtFileEvents\0\0")]
+public partial class SFCSPrtFileClass : _DSFCSPrtFile, SFCSPrtFile, _DSFCSPrtFileEvents_Event
+{
+    /// <summary>
+    /// Clears the document list, so a new print batch does not also print files queued earlier.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void ResetDocInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddDocInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pDocName);
+    /// <summary>
+    /// Prints every document added since the last ResetDocInfo. Failure is reported only through
+    /// the returned int.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int MakePrintMission();
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void AboutBox();
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.GuidAttribute("F19C3906-E2E7-4E89-91BF-2909F8503F3B")]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSSendMailEvents\0\0")]
+public partial class SFCSSendMailClass : _DSFCSSendMail, SFCSSendMail, _DSFCSSendMailEvents_Event
+{
+    /// <summary>
+    /// The recipient, cc and attachment lists are each reset separately. Every list that is not
+    /// reset before a new mail keeps the entries from the previous mail.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void ResetToInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddToInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pToAddress);
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void ResetCcInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddCcInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCcAddress);
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void ResetAttachInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddAttachInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAttachName);
+    /// <summary>
+    /// Sends to the accumulated To, Cc and attachment lists, with only the subject and body passed
+    /// in directly. Any list left uncleared from the last mail goes out again.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int MakeEMailMission([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pSubject, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTheBody);
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void AboutBox();
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.GuidAttribute("D073E414-9992-4C02-9C5B-BF771408804C")]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSSendFaxEvents\0\0")]
+public partial class SFCSSendFaxClass : _DSFCSSendFax, SFCSSendFax, _DSFCSSendFaxEvents_Event
+{
+    /// <summary>
+    /// Clears the recipient list. The following AddSendInfo or AddSendInfoEx calls then build the
+    /// recipients of the next fax.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void ResetSendInfo();
+    /// <summary>
+    /// The string fields are positional BSTRs, and swapping two of them compiles without complaint
+    /// while sending the wrong data. The three trailing shorts are passed on unchecked.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddSendInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFax, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCompany, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pDivision, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pPosition, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pName, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTitle, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTelephone, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pZipCode, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAddress1, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAddress2, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFCode, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFreeArea, short sSpeed, short sComp, short sEcm);
+    /// <summary>
+    /// Clears the document list for the next fax. Without this, documents from the previous job are
+    /// sent again.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void ResetDocInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddDocInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pDocName);
+    /// <summary>
+    /// Applies one short setting to the document list. Its effect relative to the AddDocInfo calls
+    /// is decided by the server.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void SetDocInfoParam(short sParam);
+    /// <summary>
+    /// Uses the recipients and documents gathered since the last resets. The parameter name pAcount
+    /// is the declared name as it stands, and COM dispatch binds by position here.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int MakeSendMission([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCoverName, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserInfo, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserID, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAcount);
+    /// <summary>
+    /// Extends AddSendInfo with three extra trailing arguments: sLine, sPriority and the string
+    /// pTime. Every argument before them keeps the same order as in AddSendInfo.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int AddSendInfoEx([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFax, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCompany, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pDivision, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pPosition, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pName, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTitle, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTelephone, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pZipCode, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAddress1, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAddress2, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFCode, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFreeArea, short sSpeed, short sComp, short sEcm, short sLine, short sPriority, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTime);
+    /// <summary>
+    /// The result here comes only from the returned int, which is PreserveSig behavior.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int SetupPrinter([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFolder, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFileName);
+    /// <summary>
+    /// Returns a BSTR directly rather than a status code, so a failure cannot be told apart by a
+    /// status value here.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)]
+    public virtual extern string TerminatePrinter();
+    /// <summary>
+    /// Same as MakeSendMission, with a font name and a font size inserted after the cover name.
+    /// Argument order matters because the binding is positional.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(10)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int MakeSendMissionEx([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCoverName, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFontName, short sFontSize, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserInfo, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserID, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAcount);
+    /// <summary>
+    /// Writes a transfer file instead of queueing a send. It takes no account argument, unlike the
+    /// MakeSendMission variants.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(11)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int MakeTransFileForMailToFax([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTransFile, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCoverName, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFontName, short sFontSize, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserInfo, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserID);
+    /// <summary>
+    /// Same arguments as MakeSendMissionEx, with the target shared folder added in front.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(12)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern int MakeSendMissionToSharedFolder([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pSharedFolder, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCoverName, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFontName, short sFontSize, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserInfo, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserID, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAcount);
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    public virtual extern void AboutBox();
+}
+
+/// <summary>
+/// Late-bound dispatch interface, so calls go through IDispatch and are matched by the DispId on
+/// each member, not by the position of the declaration. Renumbering or reusing a DispId redirects
+/// calls to a different server method, while reordering the declarations has no effect.
+/// </summary>
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("B53308B5-639F-4983-8B18-00D3115C5F1D")]
+public interface _DSFCSEnv
+{
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int CheckInstall();
+    /// <summary>
+    /// lMode chooses which subfolder is checked. GetSubFolder takes the same lMode, so the two
+    /// calls should agree on its values.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int CheckSubFolder([global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)] int lMode);
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int CheckServiceStatus();
+    /// <summary>
+    /// Every folder getter writes its path into pGet and returns an I4 status. The path is only
+    /// valid after that status has been checked.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int GetSfcsFolder([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int GetCtrlFolder([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int GetDataFolder([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int GetSubFolder([global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)] int lMode, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    /// <summary>
+    /// pDefault is a caller-supplied fallback passed to the server along with the section and key.
+    /// The result comes back in pGet, while the return value is a status.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int GetRunInfoString([global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pSection, [global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pKey, [global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pDefault, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    /// <summary>
+    /// Unlike GetRunInfoString, the value itself comes back as the return, so here an int is a
+    /// setting and not a status. The default goes in through lDefault.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int GetRunInfoInt([global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pSection, [global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pKey, [global::System.Runtime.InteropServices.In, global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)] int lDefault);
+    [global::System.Runtime.InteropServices.DispIdAttribute(10)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.I4)]
+    int GetViewerFolder([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    /// <summary>
+    /// DispId -552 is the standard dispatch id for AboutBox. Keep this value so that containers
+    /// which look the member up by that id still find it.
+    /// </summary>
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AboutBox();
+}
+
+
+}
