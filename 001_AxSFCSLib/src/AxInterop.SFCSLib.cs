@@ -1201,4 +1201,152 @@ public class AxSFCSLogSned : System.Windows.Forms.AxHost
 	        this.parent = parent;
 		}
 	}
+
+
+
+	/// <summary>
+	/// AxHost 类封装给定控件的激活 Microsoft
+	/// ActiveX 控件的属性、方法和事件。因为 ActiveX
+	/// 控件通常至少使用成百上千的方法和属性，所以
+	/// 不可能在这里列出所有。相反，由您负责以
+	/// 指定适合您的应用程序需要的成员。
+	/// </summary>
+	[System.Windows.Forms.AxHost.ClsidAttribute("{d073e414-9992-4c02-9c5b-bf771408804c}")]
+	[DesignTimeVisible(true)]
+	public class AxSFCSSendFax : System.Windows.Forms.AxHost
+	{
+		/// <summary>
+		/// Null until AttachInterfaces succeeds. Every method below is guarded on it.
+		/// </summary>
+		private SFCSLib._DSFCSSendFax ocx;
+        private AxSFCSSendFaxEventMulticaster eventMulticaster;
+        private System.Windows.Forms.AxHost.ConnectionPointCookie cookie;
+
+		/// <summary>
+		/// Must match the ClsidAttribute CLSID on this class.
+		/// </summary>
+		public AxSFCSSendFax() : base("d073e414-9992-4c02-9c5b-bf771408804c")
+		{
+		}
+
+	
+		public virtual void ResetSendInfo()
+		{
+			if (ocx == null)
+			{
+				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ResetSendInfo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+			}
+			ocx.ResetSendInfo();
+		}
+
+	
+		public virtual int AddSendInfo(string pFax, string pCompany, string pDivision, string pPosition, string pName, string pTitle, string pTelephone, string pZipCode, string pAddress1, string pAddress2, string pFCode, string pFreeArea, short sSpeed, short sComp, short sEcm)
+		{
+			if (ocx == null)
+			{
+				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddSendInfo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+			}
+			// The recipients accumulate until ResetSendInfo.
+			int ret = ocx.AddSendInfo(pFax, pCompany, pDivision, pPosition, pName, pTitle, pTelephone, pZipCode, pAddress1, pAddress2, pFCode, pFreeArea, sSpeed, sComp, sEcm);
+			return ret;
+		}
+
+	
+		public virtual void ResetDocInfo()
+		{
+			if (ocx == null)
+			{
+				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ResetDocInfo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+			}
+			ocx.ResetDocInfo();
+		}
+
+	
+		public virtual int AddDocInfo(string pDocName)
+		{
+			if (ocx == null)
+			{
+				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddDocInfo", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+			}
+			// The documents accumulate until ResetDocInfo.
+			int ret = ocx.AddDocInfo(pDocName);
+			return ret;
+		}
+
+	
+		public virtual void SetDocInfoParam(short sParam)
+		{
+			if (ocx == null)
+			{
+				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("SetDocInfoParam", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+			}
+			ocx.SetDocInfoParam(sParam);
+		}
+
+	
+		public virtual int MakeSendMission(string pCoverName, string pUserInfo, string pUserID, string pAcount)
+		{
+			if (ocx == null)
+			{
+				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MakeSendMission", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+			}
+			// Uses the recipients and documents gathered since the last resets.
+			int ret = ocx.MakeSendMission(pCoverName, pUserInfo, pUserID, pAcount);
+			return ret;
+		}
+
+		protected override void CreateSink()
+		{
+			try 
+            {
+                // Exceptions are swallowed. On failure this control raises no events.
+                eventMulticaster = new AxSFCSSendFaxEventMulticaster(this);
+                cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(ocx, eventMulticaster, typeof(SFCSLib._DSFCSSendFaxEvents));
+			}
+			catch (Exception) 
+			{
+			}
+		}
+
+		protected override void DetachSink()
+		{
+			try 
+			{
+				// A null cookie from a failed CreateSink is caught here.
+				cookie.Disconnect();
+			} 
+			catch (Exception) 
+			{
+			}
+		}
+
+		protected override void AttachInterfaces()
+		{
+			try 
+			{
+				// A failed cast leaves ocx null, so later calls throw
+				// InvalidActiveXStateException.
+				ocx = (SFCSLib._DSFCSSendFax)GetOcx();
+			}
+			catch (Exception) 
+			{
+			}
+		}
+
+	
+	}
+
+	/// <summary>
+	/// Summary description for _DSFCSSendFaxEvents.
+	/// </summary>
+	[System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
+	public class AxSFCSSendFaxEventMulticaster : SFCSLib._DSFCSSendFaxEvents
+	{
+		private AxSFCSSendFax parent;
+
+		public AxSFCSSendFaxEventMulticaster(AxSFCSSendFax parent)
+		{
+	        this.parent = parent;
+		}
+	}
 }

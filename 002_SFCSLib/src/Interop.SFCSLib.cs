@@ -363,5 +363,307 @@ public interface _DSFCSEnv
     void AboutBox();
 }
 
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("B61578A6-55C0-4A96-AE55-4D6478BFD1C9")]
+public interface _DSFCSLogSned
+{
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int Load(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void Release();
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int Reload(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecCount();
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecItemString(int lRec, short sItem, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecItemInt(int lRec, short sItem, ref int plGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void ResetDelInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int AddDelInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pJobID);
+    [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int MakeDelMission();
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AboutBox();
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.GuidAttribute("B61578A6-55C0-4A96-AE55-4D6478BFD1C9")]
+[global::System.Runtime.InteropServices.CoClassAttribute(typeof(SFCSLogSnedClass))]
+public interface SFCSLogSned : _DSFCSLogSned, _DSFCSLogSnedEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
+public interface _DSFCSLogSnedEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("C23059CB-F27B-46D9-9BA4-279EA980DB54")]
+public interface _DSFCSLogRecv
+{
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int Load(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void Release();
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int Reload(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecCount();
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecItemString(int lRec, short sItem, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecItemInt(int lRec, short sItem, ref int plGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void ResetDelInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int AddDelInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pJobID);
+    [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int MakeDelMission();
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AboutBox();
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.GuidAttribute("C23059CB-F27B-46D9-9BA4-279EA980DB54")]
+[global::System.Runtime.InteropServices.CoClassAttribute(typeof(SFCSLogRecvClass))]
+public interface SFCSLogRecv : _DSFCSLogRecv, _DSFCSLogRecvEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
+public interface _DSFCSLogRecvEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("D35C0C33-9F90-45E7-A725-465485EDDE64")]
+public interface _DSFCSPrtFile
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.GuidAttribute("D35C0C33-9F90-45E7-A725-465485EDDE64")]
+[global::System.Runtime.InteropServices.CoClassAttribute(typeof(SFCSPrtFileClass))]
+public interface SFCSPrtFile : _DSFCSPrtFile, _DSFCSPrtFileEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
+public interface _DSFCSPrtFileEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("A904AAC1-D97A-4C90-A4E5-AEE67E252F90")]
+public interface _DSFCSSendMail
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.GuidAttribute("A904AAC1-D97A-4C90-A4E5-AEE67E252F90")]
+[global::System.Runtime.InteropServices.CoClassAttribute(typeof(SFCSSendMailClass))]
+public interface SFCSSendMail : _DSFCSSendMail, _DSFCSSendMailEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
+public interface _DSFCSSendMailEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("AF0A2E2F-0176-4ADD-905A-984A0E83FADC")]
+public interface _DSFCSSendFax
+{
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void ResetSendInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int AddSendInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFax, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCompany, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pDivision, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pPosition, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pName, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTitle, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pTelephone, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pZipCode, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAddress1, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAddress2, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFCode, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pFreeArea, short sSpeed, short sComp, short sEcm);
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void ResetDocInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int AddDocInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pDocName);
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void SetDocInfoParam(short sParam);
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int MakeSendMission([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pCoverName, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserInfo, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pUserID, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pAcount);
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.GuidAttribute("AF0A2E2F-0176-4ADD-905A-984A0E83FADC")]
+[global::System.Runtime.InteropServices.CoClassAttribute(typeof(SFCSSendFaxClass))]
+public interface SFCSSendFax : _DSFCSSendFax, _DSFCSSendFaxEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComVisibleAttribute(false)]
+public interface _DSFCSSendFaxEvents_Event
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("EF768A85-0875-4131-8A18-B89DD73527EF")]
+public interface _DSFCSLogQue
+{
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int Load(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void Release();
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int Reload(short sDlg);
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecCount();
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecItemString(int lRec, short sItem, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecItemInt(int lRec, short sItem, ref int plGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void ResetDelInfo();
+    [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int AddDelInfo([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] string pJobID);
+    [global::System.Runtime.InteropServices.DispIdAttribute(9)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int MakeDelMission();
+    [global::System.Runtime.InteropServices.DispIdAttribute(10)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecComStatus(int lRec, ref int plGetStatus);
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AboutBox();
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("DB709EAB-70F9-456B-803E-0C169D06306B")]
+public interface _DSFCSLogDiff
+{
+    [global::System.Runtime.InteropServices.DispIdAttribute(1)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecvAddNoti();
+    [global::System.Runtime.InteropServices.DispIdAttribute(2)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecvRecItemString(short sItem, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(3)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecvRecItemInt(short sItem, ref int plGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(4)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetSendAddNoti();
+    [global::System.Runtime.InteropServices.DispIdAttribute(5)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetSendRecItemString(short sItem, [global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(6)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetSendRecItemInt(short sItem, ref int plGet);
+    [global::System.Runtime.InteropServices.DispIdAttribute(7)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetRecvDelNoti([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGetJobID);
+    [global::System.Runtime.InteropServices.DispIdAttribute(8)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int GetSendDelNoti([global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] ref string pGetJobID);
+    [global::System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AboutBox();
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("1C5C7B4D-2661-4EF5-B5EB-B47F2CFE8BCA")]
+public interface _DSFCSEnvEvents
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("82439B90-793B-4EAF-AE4A-279DC5B1B102")]
+public interface _DSFCSLogQueEvents
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("3CCE4726-13D3-4394-B6AB-E49DB0A2F41C")]
+public interface _DSFCSLogSnedEvents
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("EB6773DA-AB02-452E-8716-A53A2997E44D")]
+public interface _DSFCSLogRecvEvents
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("10F23C8E-98F9-4A7C-A735-6D7E81ECADC9")]
+public interface _DSFCSLogDiffEvents
+{
+}
+
+[global::System.Runtime.InteropServices.ComImportAttribute]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
+[global::System.Runtime.InteropServices.GuidAttribute("58CD5E09-D40D-4650-9822-C49DB6DF4734")]
+public interface _DSFCSSendFaxEvents
+{
+}
+
 
 }
