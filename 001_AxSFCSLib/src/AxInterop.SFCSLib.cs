@@ -234,6 +234,27 @@ public class AxSFCSEnv : System.Windows.Forms.AxHost
 			}
 		}
 
+		/// <summary>
+		/// ActiveX is hosted on Windows only. Elsewhere the control makes no window and takes its
+		/// object from the class registered under its ProgID. A failure is swallowed as in
+		/// AttachInterfaces, so ocx stays null and calls throw InvalidActiveXStateException.
+		/// </summary>
+		protected override void CreateHandle()
+		{
+			if (Environment.OSVersion.Platform == PlatformID.Win32NT)
+			{
+				base.CreateHandle();
+				return;
+			}
+			try 
+			{
+				if (ocx == null) ocx = (SFCSLib._DSFCSEnv)Microsoft.VisualBasic.Interaction.CreateObject("SFCSLib.SFCSEnv.1", "");
+			}
+			catch (Exception) 
+			{
+			}
+		}
+
 		protected override void AttachInterfaces()
 		{
 			try 
@@ -1315,6 +1336,27 @@ public class AxSFCSLogSned : System.Windows.Forms.AxHost
 				// A null cookie from a failed CreateSink is caught here.
 				cookie.Disconnect();
 			} 
+			catch (Exception) 
+			{
+			}
+		}
+
+		/// <summary>
+		/// ActiveX is hosted on Windows only. Elsewhere the control makes no window and takes its
+		/// object from the class registered under its ProgID. A failure is swallowed as in
+		/// AttachInterfaces, so ocx stays null and calls throw InvalidActiveXStateException.
+		/// </summary>
+		protected override void CreateHandle()
+		{
+			if (Environment.OSVersion.Platform == PlatformID.Win32NT)
+			{
+				base.CreateHandle();
+				return;
+			}
+			try 
+			{
+				if (ocx == null) ocx = (SFCSLib._DSFCSSendFax)Microsoft.VisualBasic.Interaction.CreateObject("SFCSLib.SFCSSendFax.1", "");
+			}
 			catch (Exception) 
 			{
 			}
