@@ -4,7 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 
-packages="mono-complete xvfb xdotool fonts-ipafont-gothic"
+packages="mono-complete gcc xvfb xdotool fonts-ipafont-gothic"
 if ! dpkg -s $packages >/dev/null 2>&1; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y $packages
@@ -14,7 +14,9 @@ dotnet build SrvApi.slnx
 tests=tests/SrvApi.Tests/bin/Debug/net48
 for bin in 003_SrvApi/src/bin/Debug/net48 $tests; do
     # A copy of the Mono runtime named as the program: see start.sh.
-    cp /usr/bin/mono-sgen $bin/SrvApi
+    cp --remove-destination /usr/bin/mono-sgen $bin/SrvApi
+    # The stand-in of KERNEL32's GetPrivateProfileStringA, where Mono looks for it.
+    gcc -shared -fPIC -O2 -Wall -o $bin/libKERNEL32.so stubs/kernel32/kernel32.c
 done
 
 runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
@@ -22,4 +24,4 @@ runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.ex
 # registry, under $HOME) apart from the user's.
 export HOME=$(mktemp -d)
 export MONO_IOMAP=all
-xvfb-run -a mono $runner $tests/SrvApi.Tests.dll -parallel none
+xvfb-run -a mono $runner $tests/SrvApi.Tests.dll -parallel none -noshadow

@@ -358,9 +358,9 @@ Friend Class Form1
             ' path error also gives False.
             Dim strBase As String = System.IO.Path.GetFullPath(s_strCommonFolder)
             Dim strFull As String = System.IO.Path.GetFullPath(strPath)
-            ' Without the trailing backslash, "\\srv\Work" would also match "\\srv\WorkX\...".
-            If (VB.Right(strBase, 1) <> "\") Then
-                strBase = strBase & "\"
+            ' Without the trailing separator, "\\srv\Work" would also match "\\srv\WorkX\...".
+            If (VB.Right(strBase, 1) <> System.IO.Path.DirectorySeparatorChar) Then
+                strBase = strBase & System.IO.Path.DirectorySeparatorChar
             End If
             If (strFull.Length <= strBase.Length) Then
                 Return False

@@ -3,7 +3,8 @@
 
 ''' <summary>
 ''' An engine folder with RUN and a shared folder, both new; SFCS_FOLDER points at the engine. Start
-''' opens Form1 as the program does. A timer keeps the text of each message box and closes it.
+''' opens Form1 as the program does. A timer keeps the text of each message box and closes it, and
+''' hands a folder dialog to AnswerDialog.
 ''' </summary>
 Friend Class Program
     Implements IDisposable
@@ -13,6 +14,7 @@ Friend Class Program
     Public ReadOnly Common As String = NewFolder()
     Public ReadOnly Messages As New List(Of String)
     Public Form As Form1
+    Public AnswerDialog As Action(Of Form)
     Private WithEvents MessageCatcher As New Timer With {.Interval = 50, .Enabled = True}
 
     Public Sub New()
@@ -24,10 +26,27 @@ Friend Class Program
         Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     End Function
 
+    ''' <summary>Opens Form1, closing the one opened before.</summary>
     Public Function Start() As Form1
+        CloseForm()
         Form = New Form1()
         Form.Show()
         Return Form
+    End Function
+
+    ''' <summary>Writes a request into the shared folder.</summary>
+    Public Sub Request(ByVal Name As String, ByVal Text As String)
+        File.WriteAllText(Path.Combine(Common, Name), Text)
+    End Sub
+
+    ''' <summary>Puts the shared folder into the box and presses 取得開始.</summary>
+    Public Sub StartTaking()
+        Form.TextCMNFOLDER.Text = Common
+        Form.CommandOK.PerformClick()
+    End Sub
+
+    Public Function Missions() As String()
+        Return Directory.GetFiles(Run).Select(Function(Mission) File.ReadAllText(Mission)).ToArray()
     End Function
 
     ''' <summary>Runs the message loop until Done is true; fails after 15 seconds.</summary>
@@ -45,13 +64,19 @@ Friend Class Program
             If Box.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
                 Box.Close()
+            ElseIf Box.GetType().Name = "DialogForm" AndAlso AnswerDialog IsNot Nothing Then
+                AnswerDialog(Box)
             End If
         Next
     End Sub
 
+    Private Sub CloseForm()
+        If Form IsNot Nothing Then Form.Dispose()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         MessageCatcher.Dispose()
-        If Form IsNot Nothing Then Form.Dispose()
+        CloseForm()
         Application.DoEvents()
         Directory.Delete(Engine, True)
         Directory.Delete(Common, True)
@@ -68,7 +93,7 @@ Friend Class ChildProgram
     Public ReadOnly Process As Process
 
     Public Sub New(ByVal Engine As String)
-        Dim Folder As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim Folder As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
         Dim Info As New ProcessStartInfo(Path.Combine(Folder, "SrvApi"), "SrvApi.exe")
         Info.WorkingDirectory = Folder
         Info.UseShellExecute = False
