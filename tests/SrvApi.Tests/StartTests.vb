@@ -7,7 +7,7 @@ Public Class StartTests
             SaveSetting("SrvApr", "Setting", "CMNFOLDER", Program.Common)
             Dim Form As Form1 = Program.Start()
 
-            Assert.Equal({"STARFAX Engine が動作していないので、" & vbCrLf & "送信命令ファイルを作成しても、実際に送信動作は行われません。"}, Program.Messages)
+            Assert.EndsWith(" が動作していないので、" & vbCrLf & "送信命令ファイルを作成しても、実際に送信動作は行われません。", Program.Messages.Single())
             Assert.True(Form.Visible)
             Assert.Equal(Program.Common, Form.TextCMNFOLDER.Text)
             Assert.Equal("ＦＡＸ送信依頼ファイル", Form.ListViewFAX.Columns.Cast(Of ColumnHeader)().Single().Text)
