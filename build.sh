@@ -4,7 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 
-packages="mono-complete gcc xvfb xdotool fonts-ipafont-gothic"
+packages="mono-complete gcc xvfb xdotool fonts-ipafont-gothic e2fsprogs"
 if ! dpkg -s $packages >/dev/null 2>&1; then
     apt-get update
     DEBIAN_FRONTEND=noninteractive apt-get install -y $packages

@@ -182,7 +182,13 @@ Friend Class Form1
         ProgressFAX.Value = s_lProcLoop
 
         If (s_lProcLoop = 0) Then
-            FaxProc()
+            ' A failure such as a request that cannot be deleted is shown and ends this scan only;
+            ' the busy flag below is still reset, so the next scan tries again.
+            Try
+                FaxProc()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, s_cstTITLE)
+            End Try
         End If
 
         s_lProcLoop = s_lProcLoop + 1

@@ -129,4 +129,28 @@ Public Class RequestTests
             Assert.Equal({"送信命令フォルダが存在しません"}, Program.Messages)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' A request that cannot be deleted (made immutable here, as a lock held by another program would
+    ''' on Windows) is shown, and taken at a later scan once it can be.
+    ''' </summary>
+    <Fact>
+    Public Sub J4_TakesARequestThatCouldNotBeDeletedAtALaterScan()
+        Using Program As New Program()
+            Dim Request As String = Path.Combine(Program.Common, "a.ini")
+            Program.Request("a.ini", "[FAX]" & vbLf & "NO=03-1111-1111" & vbLf & "[DOC]" & vbLf & "FILE=a.tif" & vbLf)
+            Program.Start()
+            Program.Messages.Clear()
+            Process.Start("chattr", "+i " & Request).WaitForExit()
+            Try
+                Program.StartTaking()
+                Program.WaitUntil(Function() Program.Messages.Count = 1)
+            Finally
+                Process.Start("chattr", "-i " & Request).WaitForExit()
+            End Try
+            Program.WaitUntil(Function() Program.Missions().Length = 1)
+
+            Assert.Contains(Request, Program.Messages.Single())
+        End Using
+    End Sub
 End Class
