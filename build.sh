@@ -12,7 +12,7 @@ fi
 
 dotnet build SrvApi.slnx
 tests=tests/SrvApi.Tests/bin/Debug/net48
-for bin in 003_SrvApi/src/bin/Debug/net48 $tests; do
+for bin in SrvApi/bin/Debug/net48 $tests; do
     # A copy of the Mono runtime named as the program: see start.sh.
     cp --remove-destination /usr/bin/mono-sgen $bin/SrvApi
     # The stand-in of KERNEL32's GetPrivateProfileStringA, where Mono looks for it.

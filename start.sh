@@ -3,7 +3,7 @@
 # The engine's folder is $SFCS_FOLDER, by default ~/sfcs; its RUN folder is made when missing,
 # as the engine makes it on its first start.
 set -euo pipefail
-bin="$(cd "$(dirname "$0")" && pwd)/003_SrvApi/src/bin/Debug/net48"
+bin="$(cd "$(dirname "$0")" && pwd)/SrvApi/bin/Debug/net48"
 export SFCS_FOLDER="${SFCS_FOLDER:-$HOME/sfcs}"
 export MONO_IOMAP=all
 mkdir -p "$SFCS_FOLDER/RUN"
