@@ -2,9 +2,9 @@ namespace SFCSLib
 {
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate | System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
 [global::System.Runtime.InteropServices.GuidAttribute("409A4E39-6249-43EE-AC41-D285AD07C429")]
-[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSLogSnedEvents\0\0")]
 public partial class SFCSLogSnedClass : _DSFCSLogSned, SFCSLogSned, _DSFCSLogSnedEvents_Event
 {
@@ -77,9 +77,9 @@ public partial class SFCSLogSnedClass : _DSFCSLogSned, SFCSLogSned, _DSFCSLogSne
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate | System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
 [global::System.Runtime.InteropServices.GuidAttribute("4B067C5B-7226-407F-B29A-5CB60531FB0D")]
-[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSLogRecvEvents\0\0")]
 public partial class SFCSLogRecvClass : _DSFCSLogRecv, SFCSLogRecv, _DSFCSLogRecvEvents_Event
 {
@@ -128,9 +128,9 @@ public partial class SFCSLogRecvClass : _DSFCSLogRecv, SFCSLogRecv, _DSFCSLogRec
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate | System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
 [global::System.Runtime.InteropServices.GuidAttribute("68789A01-2565-4306-9BDD-203493D6D57C")]
-[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSPrtFileEvents\0\0")]
 public partial class SFCSPrtFileClass : _DSFCSPrtFile, SFCSPrtFile, _DSFCSPrtFileEvents_Event
 {
@@ -156,9 +156,9 @@ public partial class SFCSPrtFileClass : _DSFCSPrtFile, SFCSPrtFile, _DSFCSPrtFil
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate | System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
 [global::System.Runtime.InteropServices.GuidAttribute("F19C3906-E2E7-4E89-91BF-2909F8503F3B")]
-[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSSendMailEvents\0\0")]
 public partial class SFCSSendMailClass : _DSFCSSendMail, SFCSSendMail, _DSFCSSendMailEvents_Event
 {
@@ -197,9 +197,9 @@ public partial class SFCSSendMailClass : _DSFCSSendMail, SFCSSendMail, _DSFCSSen
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)34)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate | System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
 [global::System.Runtime.InteropServices.GuidAttribute("D073E414-9992-4C02-9C5B-BF771408804C")]
-[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+[global::System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
 [global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("SFCSLib._DSFCSSendFaxEvents\0\0")]
 public partial class SFCSSendFaxClass : _DSFCSSendFax, SFCSSendFax, _DSFCSSendFaxEvents_Event
 {
@@ -293,7 +293,7 @@ public partial class SFCSSendFaxClass : _DSFCSSendFax, SFCSSendFax, _DSFCSSendFa
 /// calls to a different server method, while reordering the declarations has no effect.
 /// </summary>
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("B53308B5-639F-4983-8B18-00D3115C5F1D")]
 public interface _DSFCSEnv
@@ -364,7 +364,7 @@ public interface _DSFCSEnv
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("B61578A6-55C0-4A96-AE55-4D6478BFD1C9")]
 public interface _DSFCSLogSned
@@ -414,7 +414,7 @@ public interface _DSFCSLogSnedEvents_Event
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("C23059CB-F27B-46D9-9BA4-279EA980DB54")]
 public interface _DSFCSLogRecv
@@ -464,7 +464,7 @@ public interface _DSFCSLogRecvEvents_Event
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("D35C0C33-9F90-45E7-A725-465485EDDE64")]
 public interface _DSFCSPrtFile
@@ -484,7 +484,7 @@ public interface _DSFCSPrtFileEvents_Event
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("A904AAC1-D97A-4C90-A4E5-AEE67E252F90")]
 public interface _DSFCSSendMail
@@ -504,7 +504,7 @@ public interface _DSFCSSendMailEvents_Event
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("AF0A2E2F-0176-4ADD-905A-984A0E83FADC")]
 public interface _DSFCSSendFax
@@ -542,7 +542,7 @@ public interface _DSFCSSendFaxEvents_Event
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("EF768A85-0875-4131-8A18-B89DD73527EF")]
 public interface _DSFCSLogQue
@@ -583,7 +583,7 @@ public interface _DSFCSLogQue
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4112)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("DB709EAB-70F9-456B-803E-0C169D06306B")]
 public interface _DSFCSLogDiff
@@ -618,7 +618,7 @@ public interface _DSFCSLogDiff
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("1C5C7B4D-2661-4EF5-B5EB-B47F2CFE8BCA")]
 public interface _DSFCSEnvEvents
@@ -626,7 +626,7 @@ public interface _DSFCSEnvEvents
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("82439B90-793B-4EAF-AE4A-279DC5B1B102")]
 public interface _DSFCSLogQueEvents
@@ -634,7 +634,7 @@ public interface _DSFCSLogQueEvents
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("3CCE4726-13D3-4394-B6AB-E49DB0A2F41C")]
 public interface _DSFCSLogSnedEvents
@@ -642,7 +642,7 @@ public interface _DSFCSLogSnedEvents
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("EB6773DA-AB02-452E-8716-A53A2997E44D")]
 public interface _DSFCSLogRecvEvents
@@ -650,7 +650,7 @@ public interface _DSFCSLogRecvEvents
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("10F23C8E-98F9-4A7C-A735-6D7E81ECADC9")]
 public interface _DSFCSLogDiffEvents
@@ -658,7 +658,7 @@ public interface _DSFCSLogDiffEvents
 }
 
 [global::System.Runtime.InteropServices.ComImportAttribute]
-[global::System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4096)]
+[global::System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
 [global::System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
 [global::System.Runtime.InteropServices.GuidAttribute("58CD5E09-D40D-4650-9822-C49DB6DF4734")]
 public interface _DSFCSSendFaxEvents
