@@ -65,7 +65,7 @@ Friend Class Form1
         End If
 
         '   STARFAX Engine がインストールされているか確認する
-        If (SFCSEnv1.CheckInstall <> 0) Then
+        If (SFCSEnv1.CheckInstall <> SFCSENV_SUCCESS) Then
             MsgBox("STARFAX Engine がインストールされていない、" & vbCrLf & _
                 "もしくは STARFAX Engine 環境設定プログラム でフォルダ環境が設定されていません。", MsgBoxStyle.Critical, s_cstTITLE)
             Me.Close()
@@ -81,7 +81,7 @@ Friend Class Form1
         End If
 
         ' This is only a warning. Requests are still taken and turned into send commands.
-        If (SFCSEnv1.CheckServiceStatus = 0) Then
+        If (SFCSEnv1.CheckServiceStatus = SFCSENV_SERVICE_STOP) Then
             MsgBox("STARFAX Engine が動作していないので、" & vbCrLf & _
                 "送信命令ファイルを作成しても、実際に送信動作は行われません。", MsgBoxStyle.Exclamation, s_cstTITLE)
         End If
@@ -253,8 +253,8 @@ Friend Class Form1
             End If
 
             SFCSSendFax1.ResetSendInfo()
-            lErrCode = SFCSSendFax1.AddSendInfo(strFAX, "", "", "", "", "", "", "", "", "", "", "", 0, 0, 0)
-            If (lErrCode <> 0) Then
+            lErrCode = SFCSSendFax1.AddSendInfo(strFAX, "", "", "", "", "", "", "", "", "", "", "", SFCSSENDFAX_SPEED_AUTO, SFCSSENDFAX_COMP_AUTO, SFCSSENDFAX_ECM_AUTO)
+            If (lErrCode <> SFCSSENDFAX_SUCCESS) Then
                 MsgBox("メモリエラーが発生しました", MsgBoxStyle.Critical, s_cstTITLE)
                 Exit While
 
@@ -263,56 +263,56 @@ Friend Class Form1
 
             SFCSSendFax1.ResetDocInfo()
             lErrCode = SFCSSendFax1.AddDocInfo(strDocFullPath)
-            If (lErrCode <> 0) Then
+            If (lErrCode <> SFCSSENDFAX_SUCCESS) Then
                 MsgBox("メモリエラーが発生しました", MsgBoxStyle.Critical, s_cstTITLE)
                 Exit While
 
 
             End If
 
-            SFCSSendFax1.SetDocInfoParam(1)
+            SFCSSendFax1.SetDocInfoParam(SFCSSENDFAX_DOCPAPAME_DELETE)
 
             ' Codes 1-5 and 100-105 each show a message; 0 and any other code show nothing.
             lErrCode = SFCSSendFax1.MakeSendMission("", "", "", "")
-            If (lErrCode = 0) Then
+            If (lErrCode = SFCSSENDFAX_SUCCESS) Then
 
-            ElseIf (lErrCode = 1) Then
+            ElseIf (lErrCode = SFCSSENDFAX_ERR_NoMisFolder) Then
                 MsgBox("送信命令フォルダが存在しません", MsgBoxStyle.Exclamation, s_cstTITLE)
 
-            ElseIf (lErrCode = 2) Then
+            ElseIf (lErrCode = SFCSSENDFAX_ERR_GetMisFolder) Then
                 MsgBox("送信命令フォルダの取得に失敗しました", MsgBoxStyle.Exclamation, s_cstTITLE)
 
-            ElseIf (lErrCode = 3) Then
+            ElseIf (lErrCode = SFCSSENDFAX_ERR_GetTempFolder) Then
                 MsgBox("一時フォルダの取得に失敗しました", MsgBoxStyle.Exclamation, s_cstTITLE)
 
-            ElseIf (lErrCode = 4) Then
+            ElseIf (lErrCode = SFCSSENDFAX_ERR_GetTempFile) Then
                 MsgBox("一時ファイルの取得に失敗しました", MsgBoxStyle.Exclamation, s_cstTITLE)
 
-            ElseIf (lErrCode = 5) Then
+            ElseIf (lErrCode = SFCSSENDFAX_ERR_MakeMisName) Then
                 MsgBox("送信命令ファイル名の作成に失敗しました", MsgBoxStyle.Exclamation, s_cstTITLE)
 
             Else
-                If (lErrCode = 100) Then
+                If (lErrCode = SFCSSENDFAX_ERR_PARAM_INFO) Then
                     MsgBox("パラメータエラー: 送信命令ファイル作成情報が指定されていません。", MsgBoxStyle.Exclamation, s_cstTITLE)
 
                 Else
-                    If (lErrCode = 101) Then
+                    If (lErrCode = SFCSSENDFAX_ERR_PARAM_SENDNUM) Then
                         MsgBox("パラメータエラー: 相手先数の指定が 0 です。", MsgBoxStyle.Exclamation, s_cstTITLE)
 
                     Else
-                        If (lErrCode = 102) Then
+                        If (lErrCode = SFCSSENDFAX_ERR_PARAM_SENDINFO) Then
                             MsgBox("パラメータエラー: 相手先情報が指定されていません。", MsgBoxStyle.Exclamation, s_cstTITLE)
 
                         Else
-                            If (lErrCode = 103) Then
+                            If (lErrCode = SFCSSENDFAX_ERR_PARAM_FAX) Then
                                 MsgBox("パラメータエラー: FAX番号が指定されていません。", MsgBoxStyle.Exclamation, s_cstTITLE)
 
                             Else
-                                If (lErrCode = 104) Then
+                                If (lErrCode = SFCSSENDFAX_ERR_PARAM_DOCorCOVER) Then
                                     MsgBox("パラメータエラー: 送信原稿ファイル、送付状ファイルが、ともに指定されていません。", MsgBoxStyle.Exclamation, s_cstTITLE)
 
                                 Else
-                                    If (lErrCode = 105) Then
+                                    If (lErrCode = SFCSSENDFAX_ERR_PARAM_DOCNAME) Then
                                         MsgBox("パラメータエラー: 送信原稿ファイル名が指定されていません。", MsgBoxStyle.Exclamation, s_cstTITLE)
 
                                     End If
