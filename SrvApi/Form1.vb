@@ -55,7 +55,6 @@ Friend Class Form1
 #End Region
 
 	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim strMsg As New VB6.FixedLengthString(16)
 
         '前処理：プログラムを二重起動できなくする
         If UBound(System.Diagnostics.Process.GetProcessesByName(System.Diagnostics.Process.GetCurrentProcess.ProcessName)) > 0 Then
@@ -205,10 +204,10 @@ Friend Class Form1
 	End Sub
 	
 	Private Sub FaxProc()
-        Dim strDocFolder As String
+        Dim strSendFullPath As String
         Dim strSEND As String
         Dim strFAX As String
-        Dim strKind As String
+        Dim strDocFile As String
         Dim Item As Object
         Dim strDocFullPath As String
         Dim lErrCode As Integer
@@ -222,10 +221,10 @@ Friend Class Form1
         While (Dir(strSEND) <> "")
 
             '発見した 送信対象ファイルをフルパスに変換する
-            strDocFolder = s_strCommonFolder & Dir(strSEND)
+            strSendFullPath = s_strCommonFolder & Dir(strSEND)
             ' An unreadable first request ends this scan, and later requests wait until it can be
             ' opened.
-            If (SUB_CheckReadFile(strDocFolder) <> True) Then
+            If (SUB_CheckReadFile(strSendFullPath) <> True) Then
                 Exit While
 
             End If
@@ -239,15 +238,15 @@ Friend Class Form1
 
 
             '送信原稿ファイルを取得する
-            strFAX = ReadINI(strDocFolder, "FAX", "NO")
-            strKind = ReadINI(strDocFolder, "DOC", "FILE")
-            strDocFullPath = s_strCommonFolder & strKind
+            strFAX = ReadINI(strSendFullPath, "FAX", "NO")
+            strDocFile = ReadINI(strSendFullPath, "DOC", "FILE")
+            strDocFullPath = s_strCommonFolder & strDocFile
 
             'SEND依頼ファイル消込み
-            Kill(strDocFolder)
+            Kill(strSendFullPath)
 
             If (SUB_CheckDocPath(strDocFullPath) <> True) Then
-                MsgBox("送信原稿ファイルが共有フォルダ内にありません: " & strKind, MsgBoxStyle.Exclamation, s_cstTITLE)
+                MsgBox("送信原稿ファイルが共有フォルダ内にありません: " & strDocFile, MsgBoxStyle.Exclamation, s_cstTITLE)
                 Exit While
 
             End If
