@@ -1,9 +1,9 @@
-' J2 browse, J3 start/stop taking requests and J4 take requests, from ../shared/JOBS.md, and the
-' rules that J4 rests on.
+' Choosing the folder, starting and stopping, and taking requests, with the rules that taking a
+' request rests on.
 Public Class RequestTests
 
     <Fact>
-    Public Sub J2_BrowsePutsTheChosenFolderIntoTheBox()
+    Public Sub BrowsePutsTheChosenFolderIntoTheBox()
         Using Program As New Program()
             Dim Form As Form1 = Program.Start()
             Dim Choice As String = "OK"
@@ -26,7 +26,7 @@ Public Class RequestTests
     <Theory>
     <InlineData("")>
     <InlineData("\\サーバーマシン名\Work")>
-    Public Sub J3_RefusesToStartWithoutAFolder(ByVal Folder As String)
+    Public Sub RefusesToStartWithoutAFolder(ByVal Folder As String)
         Using Program As New Program()
             Dim Form As Form1 = Program.Start()
             Program.Messages.Clear()
@@ -40,7 +40,7 @@ Public Class RequestTests
     End Sub
 
     <Fact>
-    Public Sub J3_StartSavesTheFolderAndStopEnablesItAgain()
+    Public Sub StartSavesTheFolderAndStopEnablesItAgain()
         Using Program As New Program()
             Dim Form As Form1 = Program.Start()
             Program.StartTaking()
@@ -60,7 +60,7 @@ Public Class RequestTests
     End Sub
 
     <Fact>
-    Public Sub J4_TurnsEachRequestIntoASendMission()
+    Public Sub TurnsEachRequestIntoASendMission()
         Using Program As New Program()
             Program.Request("a.ini", "[FAX]" & vbCrLf & "NO=03-1111-1111" & vbCrLf & "[DOC]" & vbCrLf & "FILE=a.tif" & vbCrLf)
             Program.Request("b.ini", "[FAX]" & vbCrLf & "NO=03-2222-2222" & vbCrLf & "[DOC]" & vbCrLf & "FILE=b.tif" & vbCrLf)
@@ -82,7 +82,7 @@ Public Class RequestTests
     <Theory>
     <InlineData("..\x.tif")>
     <InlineData("..\{0}2\x.tif")>
-    Public Sub J4_RefusesADocumentOutsideTheFolder(ByVal Document As String)
+    Public Sub RefusesADocumentOutsideTheFolder(ByVal Document As String)
         Using Program As New Program()
             Document = String.Format(Document, Path.GetFileName(Program.Common))
             Directory.CreateDirectory(Program.Common & "2")
@@ -104,7 +104,7 @@ Public Class RequestTests
     End Sub
 
     <Fact>
-    Public Sub J4_ReadsKeysInOtherCaseAndWithBlanks()
+    Public Sub ReadsKeysInOtherCaseAndWithBlanks()
         Using Program As New Program()
             Program.Request("a.ini", "[fax]" & vbLf & "  No =  03-1111-1111  " & vbLf & "[Doc]" & vbLf & "file=a.tif" & vbLf)
             Program.Start()
@@ -117,7 +117,7 @@ Public Class RequestTests
     End Sub
 
     <Fact>
-    Public Sub J4_ShowsTheEngineErrorAsItsMessage()
+    Public Sub ShowsTheEngineErrorAsItsMessage()
         Using Program As New Program()
             Program.Request("a.ini", "[FAX]" & vbLf & "NO=03-1111-1111" & vbLf & "[DOC]" & vbLf & "FILE=a.tif" & vbLf)
             Program.Start()
@@ -135,7 +135,7 @@ Public Class RequestTests
     ''' on Windows) is shown, and taken at a later scan once it can be.
     ''' </summary>
     <Fact>
-    Public Sub J4_TakesARequestThatCouldNotBeDeletedAtALaterScan()
+    Public Sub TakesARequestThatCouldNotBeDeletedAtALaterScan()
         Using Program As New Program()
             Dim Request As String = Path.Combine(Program.Common, "a.ini")
             Program.Request("a.ini", "[FAX]" & vbLf & "NO=03-1111-1111" & vbLf & "[DOC]" & vbLf & "FILE=a.tif" & vbLf)

@@ -1,8 +1,8 @@
-' J1 start and J5 exit, from ../shared/JOBS.md.
+' Starting the program and leaving it.
 Public Class StartTests
 
     <Fact>
-    Public Sub J1_OpensAfterTheServiceWarningAndShowsTheSavedFolder()
+    Public Sub OpensAfterTheServiceWarningAndShowsTheSavedFolder()
         Using Program As New Program()
             SaveSetting("SrvApr", "Setting", "CMNFOLDER", Program.Common)
             Dim Form As Form1 = Program.Start()
@@ -17,7 +17,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub J5_ExitEndsTheProgram()
+    Public Sub ExitEndsTheProgram()
         Using Program As New Program(), Child As New ChildProgram(Program.Engine)
             Assert.True(ChildProgram.Click("^OK$"))
             Assert.True(ChildProgram.Click("&E"))
@@ -29,7 +29,7 @@ Public Class StartTests
     <Theory>
     <InlineData(False)>
     <InlineData(True)>
-    Public Sub J1_RefusesToStartWithoutTheEngine(ByVal EngineInstalled As Boolean)
+    Public Sub RefusesToStartWithoutTheEngine(ByVal EngineInstalled As Boolean)
         Using Program As New Program()
             Directory.Delete(Program.Run)
             Using Child As New ChildProgram(If(EngineInstalled, Program.Engine, Nothing))
@@ -40,7 +40,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub J1_RefusesASecondCopy()
+    Public Sub RefusesASecondCopy()
         Using Program As New Program(), First As New ChildProgram(Program.Engine)
             Assert.True(ChildProgram.Click("^OK$"))
             Assert.NotEqual("", ChildProgram.Find("&E"))
