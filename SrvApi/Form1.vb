@@ -71,7 +71,7 @@ Friend Class Form1
             End
         End If
 
-        If (SFCSEnv1.CheckSubFolder(0) <> 0) Then
+        If (SFCSEnv1.CheckSubFolder(0) <> SFCSENV_SUCCESS) Then
             MsgBox("送信命令フォルダが存在しません。" & vbCrLf & _
                 "STARFAX Engine を１度起動することにより、" & vbCrLf & _
                 "送信命令フォルダが作成されます。", MsgBoxStyle.Critical, s_cstTITLE)
